@@ -28,7 +28,7 @@ Partial Public Class frmMain
         ContextMenu1.Enabled = False
         oTv.LabelEdit = False
         ListRes.Visible = False
-        ToolB.Visible = False
+        ToolB.Visible = True
         ' Detaching the menu leaves the tree's add, delete, rename and save items unreachable by
         ' right-click.
         oTv.ContextMenuStrip = Nothing
@@ -59,7 +59,7 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WebBrowser1.Navigate(New System.Uri("http://www.galvodex.net/selfnav.html"))
-        g_oTv = oTv
+        g_oTv = oTv : Me.ActiveControl = oTv
         ToolTip1.SetToolTip(oTv, "内容目录")
         oTv.ShowNodeToolTips = True
         g_oTv.ShowNodeToolTips = True
@@ -156,8 +156,8 @@ Partial Public Class frmMain
                 ' imgReslistview.
                 Dim nImage As Integer = If(String.IsNullOrEmpty(r("nImage").ToString), 4, CInt(r("nImage")))
                 slink = slink.Replace("http://www.galvodex.net/html/online", GetAppPath() & "data")
-                ' Tag holds only the rewritten link.
-                Dim lvi As ListViewItem = ListRes.Items.Add(sname, nImage) : lvi.Tag = slink
+                ' Tag holds "rid|link|image", the link rewritten.
+                Dim lvi As ListViewItem = ListRes.Items.Add(sname, nImage) : lvi.Tag = r("rid") & "|" & slink & "|" & nImage
             End While
             r.Close()
             Try
@@ -165,13 +165,13 @@ Partial Public Class frmMain
                 ' tab, items 2 and 3 to the two video players. With fewer than four rows the index
                 ' throws, the inner Catch ends the step, and only the earlier ones are loaded. The
                 ' query has no ORDER BY, so positions follow the order the database returns rows.
-                WBLink.Navigate(New System.Uri(ListRes.Items(0).Tag.ToString))
-                WebLab.Navigate(New System.Uri(ListRes.Items(1).Tag.ToString))
+                WBLink.Navigate(New System.Uri(Split(ListRes.Items(0).Tag.ToString, "|")(1)))
+                WebLab.Navigate(New System.Uri(Split(ListRes.Items(1).Tag.ToString, "|")(1)))
                 webPoint.Dock = DockStyle.Fill : webDemo.Dock = DockStyle.Fill
                 ' Only links containing ".wmv" are given to a player; any other link leaves the
                 ' player on whatever it had before.
-                If ListRes.Items(2).Tag.ToString.Contains(".wmv") Then webPoint.URL = ListRes.Items(2).Tag.ToString
-                If ListRes.Items(3).Tag.ToString.Contains(".wmv") Then webDemo.URL = ListRes.Items(3).Tag.ToString
+                If Split(ListRes.Items(2).Tag.ToString, "|")(1).Contains(".wmv") Then webPoint.URL = Split(ListRes.Items(2).Tag.ToString, "|")(1)
+                If Split(ListRes.Items(3).Tag.ToString, "|")(1).Contains(".wmv") Then webDemo.URL = Split(ListRes.Items(3).Tag.ToString, "|")(1)
             Catch ex As Exception
 
             End Try
@@ -476,7 +476,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnMater_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMater.Click
-        Dim f As New Form1
+        Dim f As New frmBook
+        f.Label2.Text = If(oTv.SelectedNode Is Nothing, "", oTv.SelectedNode.FullPath)
         f.ShowDialog()
 
     End Sub

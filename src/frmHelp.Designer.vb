@@ -1,0 +1,26 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmHelp
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
+        Me.SuspendLayout()
+        '
+        'WebBrowser1
+        '
+        Me.WebBrowser1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.WebBrowser1.Name = "WebBrowser1"
+        Me.WebBrowser1.TabIndex = 0
+        '
+        'frmHelp
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.Controls.Add(Me.WebBrowser1)
+        Me.Name = "frmHelp"
+        Me.Text = "帮助"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+End Class
