@@ -38,8 +38,8 @@ Public Class frmBook
         Me.Close()
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        RichTextBox1.Rtf = Nothing
-        RichTextBox2.Rtf = Nothing
+        RichTextBox1.Clear()
+        RichTextBox2.Clear()
         Me.Close()
     End Sub
 
@@ -65,10 +65,12 @@ Public Class frmBook
             RichTextBox2.Visible = True
             RichTextBox1.Rtf = ""
 
+            ' Select(0, 0) after each Rtf assignment resets the selection that Mono's RichTextBox
+            ' leaves stale, so that SelectAll takes the whole text.
             While myReader.Read
                 'copy 标题
                 '方法：模仿剪切一个正文模版，然后把标题放入剪切板中，再粘贴到正文位置。
-                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}"
+                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}" : RichTextBox2.Select(0, 0)
                 ' The fixed RTF spacer adds empty paragraphs between entries; each piece reaches
                 ' the preview by copy in RichTextBox2 and paste at RichTextBox1's caret, so rows
                 ' appear in reader order.
@@ -87,14 +89,14 @@ Public Class frmBook
                 ' Sleep(1) only pauses the thread for about a millisecond; it does not process
                 ' pending window messages.
                 Threading.Thread.Sleep(1)
-                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}"
+                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}" : RichTextBox2.Select(0, 0)
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
 
                 'copy note
-                RichTextBox2.Rtf = IIf(myReader("mTemp") = "", "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}", myReader("mTemp"))
+                RichTextBox2.Rtf = IIf(myReader("mTemp") = "", "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}", myReader("mTemp")) : RichTextBox2.Select(0, 0)
                 ' The note is loaded as RTF, so it keeps its stored formatting when pasted.
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
@@ -102,7 +104,7 @@ Public Class frmBook
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
                 Threading.Thread.Sleep(1)
-                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}"
+                RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}" : RichTextBox2.Select(0, 0)
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
                 RichTextBox1.Focus()
@@ -196,7 +198,7 @@ Public Class frmBook
                 RichTextBox1.SelectAll()
                 RichTextBox1.Paste()
 
-                RichTextBox2.Rtf = myReader("mTaskResult")
+                RichTextBox2.Rtf = myReader("mTaskResult") : RichTextBox2.Select(0, 0)
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
@@ -237,7 +239,7 @@ Public Class frmBook
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
 
-                RichTextBox2.Rtf = myReader("mTaskNote")
+                RichTextBox2.Rtf = myReader("mTaskNote") : RichTextBox2.Select(0, 0)
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
@@ -268,7 +270,7 @@ Public Class frmBook
                 RichTextBox1.SelectAll()
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
-                RichTextBox2.Rtf = myReader("mTech")
+                RichTextBox2.Rtf = myReader("mTech") : RichTextBox2.Select(0, 0)
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
