@@ -12,8 +12,16 @@ Public Class FolderTreeView
 
     Public Sub New()
         Controls.Add(TreeView1)
+        ' A root shows its path without the closing separator ("C:"); the Unix root "/" would show
+        ' nothing, so its folders stand as the roots ("/home").
         For Each sRoot As String In Directory.GetLogicalDrives()
-            AddFolder(TreeView1.Nodes, sRoot)
+            If sRoot = "/" Then
+                For Each sDir As String In Directory.GetDirectories(sRoot)
+                    AddFolder(TreeView1.Nodes, sDir)
+                Next
+            Else
+                AddFolder(TreeView1.Nodes, sRoot.TrimEnd(Path.DirectorySeparatorChar))
+            End If
         Next
     End Sub
 
@@ -26,7 +34,7 @@ Public Class FolderTreeView
         If e.Node.Nodes.Count <> 1 OrElse e.Node.Nodes(0).Text <> "" Then Return
         e.Node.Nodes.Clear()
         Try
-            For Each sDir As String In Directory.GetDirectories(e.Node.FullPath)
+            For Each sDir As String In Directory.GetDirectories(e.Node.FullPath & Path.DirectorySeparatorChar)
                 AddFolder(e.Node.Nodes, Path.GetFileName(sDir))
             Next
         Catch ex As Exception

@@ -701,7 +701,6 @@ Partial Class frmMain
         Me.btnMater.Name = "btnMater"
         Me.btnMater.Size = New System.Drawing.Size(23, 36)
         Me.btnMater.Text = "生成教材。"
-        Me.btnMater.Visible = False
         '
         'oTv
         '

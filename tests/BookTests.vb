@@ -1,0 +1,51 @@
+Public Class BookTests
+
+    <Fact>
+    Public Sub BookPreviewsTheBranchNotesAndSavesThemThroughWord()
+        Dim f As frmMain = Open(Make())
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 1")
+        Dim sDoc As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".doc")
+        Dim sPreview As String = Nothing
+        Answer("frmBook", Sub(d)
+                              Dim book As frmBook = CType(d, frmBook)
+                              AnswerMessage(DialogResult.OK)
+                              book.btnPreview.PerformClick()
+                              sPreview = book.RichTextBox1.Text
+                              Assert.Equal("Chapter 1", book.Label2.Text)
+                              AnswerFileDialog(sDoc, "Save")
+                              AnswerMessage(DialogResult.OK)
+                              book.btnDoc.PerformClick()
+                              book.btnCancel.PerformClick()
+                              Assert.Equal("", book.RichTextBox1.Text)
+                          End Sub)
+        f.btnMater.PerformClick()
+        Assert.Contains("Task A", sPreview)
+        Assert.Contains("Note of task A", sPreview)
+        Assert.DoesNotContain("Note of task C", sPreview)
+        Dim sSaved As String = IO.File.ReadAllText(sDoc)
+        Assert.Contains("Task A", sSaved)
+        Assert.Contains("Note of task A", sSaved)
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesThreeWebArchivesPerRowOfTheBranch()
+        Dim sFile As String = Make()
+        Scalar(sFile, "UPDATE CourseX SET mTaskResult = '{\rtf1 Result ' || sName || '\par}', mTaskNote = '{\rtf1 Tech ' || sName || '\par}', mTech = '{\rtf1 Demo ' || sName || '\par}' WHERE uid IN (4, 5)")
+        Dim f As frmMain = Open(sFile)
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 2")
+        Dim sDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString, "C:", "TEMP")).FullName
+        Environment.CurrentDirectory = IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(sDir))
+        Answer("frmBook", Sub(d)
+                              Dim book As frmBook = CType(d, frmBook)
+                              AnswerMessage(DialogResult.OK)
+                              book.btnSol.Visible = True
+                              book.btnSol.PerformClick()
+                              book.Close()
+                          End Sub)
+        f.btnMater.PerformClick()
+        Assert.Contains("Result Task C", IO.File.ReadAllText(IO.Path.Combine(sDir, "T-Task C.mht")))
+        Assert.Contains("Tech Task C", IO.File.ReadAllText(IO.Path.Combine(sDir, "D-Task C.mht")))
+        Assert.Contains("Demo Chapter 2", IO.File.ReadAllText(IO.Path.Combine(sDir, "P-Chapter 2.mht")))
+    End Sub
+
+End Class
