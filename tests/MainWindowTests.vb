@@ -114,6 +114,7 @@ Public Class ToolbarTests
     <Fact>
     Public Sub HelpOpensTheHelpWindow()
         Dim f As frmMain = Open(Make())
+        Assert.True(IO.File.Exists(GetAppPath() & "help.mht"))
         f.btnHelp.PerformClick()
         Dim help As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(fm) TypeOf fm Is frmHelp)
         Assert.True(help IsNot Nothing AndAlso help.Visible)
