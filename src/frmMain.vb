@@ -59,6 +59,9 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WebBrowser1.Navigate(New System.Uri("http://www.galvodex.net/selfnav.html"))
+        ' Mono's WebBrowser cannot start a browser once any other has been disposed, and a dialog
+        ' then fails on one that was never started; each is started here while it still can.
+        WebTask.Refresh() : WBLink.Refresh() : WebLab.Refresh()
         g_oTv = oTv : Me.ActiveControl = oTv
         ToolTip1.SetToolTip(oTv, "内容目录")
         oTv.ShowNodeToolTips = True
