@@ -50,6 +50,8 @@ INSERT INTO Users (UserID, Name, UserPassword, BirthDay, addDate) VALUES (1, 'st
     ''' </summary>
     Public Function Open(ByVal sFile As String) As frmMain
         g_sDbLocation = sFile : g_sUserName = "student"
+        ' Earlier tests' windows are finalized now, not while this one starts its browsers.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         Dim f As New frmMain
         f.Show()
         GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
@@ -67,18 +69,18 @@ INSERT INTO Users (UserID, Name, UserPassword, BirthDay, addDate) VALUES (1, 'st
     End Function
 
     ''' <summary>
-    ''' When a dialog whose type is named sType opens, answer runs on it.
+    ''' When a dialog whose type is named sType is on top and has settled (seen on two ticks),
+    ''' answer runs on it.
     ''' </summary>
     Public Sub Answer(ByVal sType As String, ByVal answer As Action(Of Form))
         Dim tm As New Timer With {.Interval = 50}
+        Dim seen As Form = Nothing
         AddHandler tm.Tick, Sub()
-                                For Each fm As Form In Application.OpenForms
-                                    If fm.GetType.Name = sType AndAlso fm.Visible Then
-                                        tm.Stop()
-                                        answer(fm)
-                                        Return
-                                    End If
-                                Next
+                                Dim fm As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Visible)
+                                If fm Is Nothing OrElse fm.GetType.Name <> sType Then Return
+                                If fm IsNot seen Then seen = fm : Return
+                                tm.Stop()
+                                answer(fm)
                             End Sub
         tm.Start()
     End Sub

@@ -119,6 +119,9 @@ Public Class ToolbarTests
         Dim help As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(fm) TypeOf fm Is frmHelp)
         Assert.True(help IsNot Nothing AndAlso help.Visible)
         help.Close()
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task B")
+        Answer("frmPassword", Sub(d) CType(d, frmPassword).btnCancel.PerformClick())
+        f.btnPwd.PerformClick()
     End Sub
 
     <Fact>

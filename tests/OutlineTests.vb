@@ -21,9 +21,9 @@ Public Class OutlineTests
         Assert.True(Find(f.oTv.Nodes, "Chapter 2").IsExpanded)
         f.btnCollAll.PerformClick()
         Assert.False(Find(f.oTv.Nodes, "Chapter 1").IsExpanded)
-        Scalar(sFile, "INSERT INTO CourseX (iParentID, sName, iSort) VALUES (4, 'Task D', 5)")
+        Scalar(sFile, "INSERT INTO CourseX (uid, iParentID, sName, iSort) VALUES (6, 7, 'Task E', 5), (7, 0, 'Chapter 3', 6)")
         f.btnReload.PerformClick()
-        Assert.Equal("Chapter 1(Task A,Task B),Chapter 2(Task C,Task D)", Names(f.oTv.Nodes))
+        Assert.Equal("Chapter 1(Task A,Task B),Chapter 2(Task C),Chapter 3(Task E)", Names(f.oTv.Nodes))
     End Sub
 
     <Fact>
@@ -37,6 +37,7 @@ Public Class OutlineTests
         f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 2")
         f.MenuSave.PerformClick()
         Assert.Equal("4|Chapter 2\Task B", Scalar(sFile, "SELECT iParentID || '|' || sfullname FROM CourseX WHERE uid = 3"))
+        Assert.Equal("Chapter 1,Task A,Chapter 2,Task B,Task C", Scalar(sFile, "SELECT group_concat(sName) FROM (SELECT sName FROM CourseX ORDER BY iSort)"))
         f.btnReload.PerformClick()
         Assert.Equal("Chapter 1(Task A),Chapter 2(Task B,Task C)", Names(f.oTv.Nodes))
     End Sub
