@@ -26,9 +26,9 @@ Partial Class frmBook
         Me.btnPreview = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.btnDoc = New System.Windows.Forms.Button
-        Me.RichTextBox2 = New System.Windows.Forms.RichTextBox
+        Me.RichTextBox2 = New UnicodeRichTextBox
         Me.Panel3 = New System.Windows.Forms.Panel
-        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
+        Me.RichTextBox1 = New UnicodeRichTextBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
@@ -218,12 +218,12 @@ Partial Class frmBook
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents btnDoc As System.Windows.Forms.Button
-    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox2 As UnicodeRichTextBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents btnPreview As System.Windows.Forms.Button
-    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox1 As UnicodeRichTextBox
     Friend WithEvents sfd As System.Windows.Forms.SaveFileDialog
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label

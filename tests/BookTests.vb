@@ -2,8 +2,10 @@ Public Class BookTests
 
     <Fact>
     Public Sub BookPreviewsTheBranchNotesAndSavesThemThroughWord()
-        Dim f As frmMain = Open(Make())
-        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 1")
+        Dim sFile As String = Make()
+        Scalar(sFile, "UPDATE CourseX SET sName = replace(sName, 'Chapter 1', '第一章'), sfullname = replace(sfullname, 'Chapter 1', '第一章')")
+        Dim f As frmMain = Open(sFile)
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "第一章")
         Dim sDoc As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".doc")
         Dim sPreview As String = Nothing
         Answer("frmBook", Sub(d)
@@ -11,7 +13,7 @@ Public Class BookTests
                               AnswerMessage(DialogResult.OK)
                               book.btnPreview.PerformClick()
                               sPreview = book.RichTextBox1.Text
-                              Assert.Equal("Chapter 1", book.Label2.Text)
+                              Assert.Equal("第一章", book.Label2.Text)
                               AnswerFileDialog(sDoc, "Save")
                               AnswerMessage(DialogResult.OK)
                               book.btnDoc.PerformClick()
@@ -19,12 +21,12 @@ Public Class BookTests
                               Assert.Equal("", book.RichTextBox1.Text)
                           End Sub)
         f.btnMater.PerformClick()
-        Assert.Contains("Task A", sPreview)
-        Assert.Contains("Note of task A", sPreview)
+        Assert.Contains("第一章", sPreview)
+        Assert.Contains("任务A的笔记", sPreview)
         Assert.DoesNotContain("Note of task C", sPreview)
         Dim sSaved As String = IO.File.ReadAllText(sDoc)
-        Assert.Contains("Task A", sSaved)
-        Assert.Contains("Note of task A", sSaved)
+        Assert.Contains("第一章", sSaved)
+        Assert.Contains("任务A的笔记", sSaved)
     End Sub
 
     <Fact>

@@ -12,7 +12,7 @@ Module Course
     Private Const SEED As String = "
 INSERT INTO CourseX (uid, iParentID, sName, iSort, sfullname, mTaskResult, mTemp) VALUES
  (1, 0, 'Chapter 1', 0, 'Chapter 1', NULL, ''),
- (2, 1, 'Task A', 1, 'Chapter 1\Task A', 'http://localhost/a.html', '{\rtf1 Note of task A\par}'),
+ (2, 1, 'Task A', 1, 'Chapter 1\Task A', 'http://localhost/a.html', '{\rtf1 任务A的笔记\par}'),
  (3, 1, 'Task B', 2, 'Chapter 1\Task B', NULL, ''),
  (4, 0, 'Chapter 2', 3, 'Chapter 2', NULL, ''),
  (5, 4, 'Task C', 4, 'Chapter 2\Task C', NULL, '{\rtf1 Note of task C}');

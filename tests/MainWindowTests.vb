@@ -44,26 +44,34 @@ Public Class ToolbarTests
 
     <Fact>
     Public Sub NoteOkSavesAndCancelKeeps()
-        Dim sFile As String = Make()
-        Dim f As frmMain = Open(sFile)
+        Dim f As frmMain = Open(Make())
         f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task A")
         Dim sName As String = Nothing
         Answer("frmNote", Sub(d)
                               Dim dlg As frmNote = CType(d, frmNote)
                               sName = dlg.Label1.Text
-                              Assert.Contains("Note of task A", dlg.rtfTemp.RichTextBox.Text)
-                              dlg.rtfTemp.RichTextBox.Text = "My answer"
+                              Assert.Contains("任务A的笔记", dlg.rtfTemp.RichTextBox.Text)
+                              dlg.rtfTemp.RichTextBox.Text = "我的答案"
                               dlg.btnOK.PerformClick()
                           End Sub)
         f.btnNote.PerformClick()
         Assert.Equal("Task A", sName)
-        Assert.Contains("My answer", CStr(Scalar(sFile, "SELECT mTemp FROM CourseX WHERE uid = 2")))
         Answer("frmNote", Sub(d)
                               CType(d, frmNote).rtfTemp.RichTextBox.Text = "Dropped"
                               CType(d, frmNote).btnCancel.PerformClick()
                           End Sub)
         f.btnNote.PerformClick()
-        Assert.Contains("My answer", CStr(Scalar(sFile, "SELECT mTemp FROM CourseX WHERE uid = 2")))
+        ' Each item's note is read back from the course file: the placeholder where there is none.
+        For Each sCase As String() In New String()() {New String() {"Task B", "此处填写您的笔记 目前无内容"}, New String() {"Task A", "我的答案"}}
+            f.oTv.SelectedNode = Find(f.oTv.Nodes, sCase(0))
+            Dim sShown As String = Nothing
+            Answer("frmNote", Sub(d)
+                                  sShown = CType(d, frmNote).rtfTemp.RichTextBox.Text
+                                  d.Close()
+                              End Sub)
+            f.btnNote.PerformClick()
+            Assert.Contains(sCase(1), sShown)
+        Next
     End Sub
 
     <Fact>
