@@ -837,6 +837,7 @@ Partial Class frmMain
         'txtScore
         '
         Me.txtScore.AcceptsReturn = True
+        Me.txtScore.TextBox.MinimumSize = New System.Drawing.Size(36, 0)
         Me.txtScore.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.txtScore.Name = "txtScore"
         Me.txtScore.Size = New System.Drawing.Size(36, 46)
@@ -1112,6 +1113,7 @@ Partial Class frmMain
         'labTaskName
         '
         Me.labTaskName.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.labTaskName.AutoSize = True
         Me.labTaskName.BackColor = System.Drawing.Color.Transparent
         Me.labTaskName.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labTaskName.ForeColor = System.Drawing.Color.White

@@ -140,6 +140,7 @@ Partial Class frmStati
         '
         'lbl
         '
+        Me.lbl.AutoSize = True
         Me.lbl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.lbl.ForeColor = System.Drawing.Color.Red
@@ -217,6 +218,7 @@ Partial Class frmStati
         '
         'lblLine
         '
+        Me.lblLine.AutoSize = True
         Me.lblLine.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblLine.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.lblLine.Location = New System.Drawing.Point(608, 633)
