@@ -109,6 +109,7 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub ShowRecord(ByVal iUID As String)
+        Dim r As OleDbDataReader = Nothing
         Try
             ' g_bState_NodeAdd stays True from a successful add until MenuSave clears it.
             If g_bState_NodeAdd = True Then Dim dlgMsg As New frmDemo("请先保存大纲内容！") : dlgMsg.ShowDialog() : Return
@@ -116,7 +117,7 @@ Partial Public Class frmMain
             ' FirstNode.
             If oTv.SelectedNode.FirstNode Is Nothing Then btnNote.Enabled = True : btnSave.Enabled = True Else btnNote.Enabled = False : btnSave.Enabled = False
             ' iUID goes into the SQL text as is, so it must be a numeric uid.
-            Dim r = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & iUID & ";")
+            r = CDataSvcs.GetReader("SELECT * FROM [CourseX] WHERE uid = " & iUID & ";")
             WBLink.Navigate(New System.Uri(GetAppPath() & "info.mht"))
             FaTabStrip1.SelectedItem = FaTabStripItem1
             While r.Read()
@@ -142,7 +143,9 @@ Partial Public Class frmMain
             End While
             r.Close()
         Catch ex As Exception
-
+            ' Only a failure while reading a record is told; the first ShowRecord runs before the tree
+            ' has a selection, and the selection then shows the record.
+            If r IsNot Nothing Then r.Close() : MsgBox(ex.Message, MsgBoxStyle.Critical, g_myAppConsts.MsgCaption)
         End Try
     End Sub
 
@@ -498,6 +501,7 @@ Partial Public Class frmMain
                 CDataSvcs.ExecuteNonQuery(cmd)
                 fillListRes(Label1.Text)
             End If
+            r.Close()
         Catch ex As Exception
 
         End Try
@@ -580,8 +584,8 @@ Partial Public Class frmMain
     Private Sub btnBrw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrw.Click
         If dlgBrw.ShowDialog = Windows.Forms.DialogResult.OK Then
             If dlgBrw.FileName <> "" Then
-                ' Only the file name is kept, not the folder.
-                txtTaskUrl.Text = System.IO.Path.GetFileName(dlgBrw.FileName).ToString
+                ' The whole path is kept, so ShowRecord can make a URI of it.
+                txtTaskUrl.Text = dlgBrw.FileName
             End If
         End If
     End Sub
@@ -640,7 +644,7 @@ Partial Public Class frmMain
                     System.IO.File.Copy(sourceFile, destinationFile, True)
                     Dim dlgMsg As New frmDemo("成功导出阶段工作成果文件，请到目录：【" & fld.SelectedPath & " 】中查看任务书文件，并提交给老师审核。") : dlgMsg.ShowDialog()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, g_myAppConsts.MsgCaption)
                 End Try
             End If
         End If

@@ -34,6 +34,8 @@ Public Class BookTests
         Dim sFile As String = Make()
         Scalar(sFile, "UPDATE CourseX SET mTaskResult = '{\rtf1 Result ' || sName || '\par}', mTaskNote = '{\rtf1 Tech ' || sName || '\par}', mTech = '{\rtf1 Demo ' || sName || '\par}' WHERE uid IN (4, 5)")
         Dim f As frmMain = Open(sFile)
+        ' The main window tells that this row's task link is no URI.
+        AnswerMessage(DialogResult.OK)
         f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 2")
         Dim sDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString, "C:", "TEMP")).FullName
         Environment.CurrentDirectory = IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(sDir))

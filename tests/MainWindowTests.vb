@@ -88,6 +88,11 @@ Public Class ToolbarTests
         Assert.Equal(1L, Scalar(sFile, "SELECT bRecordRead FROM CourseX WHERE uid = 3"))
         Assert.Contains("\rtf1", CStr(Scalar(sFile, "SELECT mTemp FROM CourseX WHERE uid = 3")))
         Assert.Equal(Drawing.Color.Red, tn.ForeColor)
+        ' A task link that is no URI is told when the item is shown again.
+        Dim said As Func(Of String) = AnswerMessage(DialogResult.OK)
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task A")
+        f.oTv.SelectedNode = tn
+        Assert.Equal(g_myAppConsts.MsgCaption, said())
     End Sub
 
     <Fact>

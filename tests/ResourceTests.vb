@@ -52,13 +52,20 @@ Public Class ResourceTests
     End Sub
 
     <Fact>
-    Public Sub BrowseKeepsTheTaskFileName()
+    Public Sub BrowsedTaskFileIsSavedAndShownAgain()
         Dim f As frmMain = Open(Make())
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task B")
         Dim sTask As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".java")
         IO.File.WriteAllText(sTask, "class A {}")
         AnswerFileDialog(sTask, "Open")
         Raise(f.btnBrw, "OnClick")
-        Assert.Equal(IO.Path.GetFileName(sTask), f.txtTaskUrl.Text)
+        Assert.Equal(sTask, f.txtTaskUrl.Text)
+        f.txtScore.Text = "90"
+        f.btnSave.PerformClick()
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task A")
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task B")
+        Assert.Equal("90", f.txtScore.Text)
+        Assert.Equal(sTask, f.txtTaskUrl.Text)
     End Sub
 
 End Class
