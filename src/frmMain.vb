@@ -218,8 +218,8 @@ Partial Public Class frmMain
                 tnParentNode.Nodes.Add(CType(tnNewNode.Clone, TreeNode))
                 tnParentNode.ExpandAll()
                 tnNewNode.Remove()
-                ' A former parent left with no children takes the leaf icon.
-                If tnParent.GetNodeCount(True) = 0 Then
+                ' A former parent left with no children takes the leaf icon; a root had none.
+                If tnParent IsNot Nothing AndAlso tnParent.GetNodeCount(True) = 0 Then
                     With tnParent : .ImageIndex = g_myAppConsts.ImageIndexLeaf : .SelectedImageIndex = g_myAppConsts.SelectedImageIndexLeaf : End With
                 End If
                 ' Root targets keep their icon. Only non-root targets switch to the branch icon.
@@ -275,10 +275,10 @@ Partial Public Class frmMain
             End If
             If bNodesDirty = True Then
                 'nodes have been changed
-                ToolStrip1.Items(1).Enabled = True
+                MenuSave.Enabled = True
             Else
                 'no changes have been made
-                ToolStrip1.Items(1).Enabled = False
+                MenuSave.Enabled = False
             End If
         Else
             'No nodes are present
@@ -289,10 +289,10 @@ Partial Public Class frmMain
             MenuRename.Enabled = False
             If bNodesDirty = True Then
                 'nodes have been changed
-                ToolStrip1.Items(1).Enabled = True
+                MenuSave.Enabled = True
             Else
                 'no changes have been made
-                ToolStrip1.Items(1).Enabled = False
+                MenuSave.Enabled = False
             End If
         End If
     End Sub
@@ -397,11 +397,12 @@ Partial Public Class frmMain
     Private Sub MenuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSave.Click
         Dim rNode As TreeNode = Nothing
         Try
-            ' SelectedNode.Index is the node's position among its own siblings, but it is used to
-            ' index the root collection, so the selected node has to be a root. With no selection
-            ' the NullReferenceException lands in the Catch, which shows the hint to select a
-            ' root.
-            If g_oTv.GetNodeCount(False) > 0 Then rNode = g_oTv.Nodes(g_oTv.SelectedNode.Index)
+            ' The root of the selected node is saved. With no selection the NullReferenceException
+            ' lands in the Catch, which shows the hint to select a root.
+            If g_oTv.GetNodeCount(False) > 0 Then
+                rNode = g_oTv.SelectedNode
+                While rNode.Parent IsNot Nothing : rNode = rNode.Parent : End While
+            End If
             ' rNode stays Nothing when the tree has no nodes.
             CTree.SaveNodeCollection(rNode)
             g_bState_NodesDirty = False

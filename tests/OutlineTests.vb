@@ -34,12 +34,16 @@ Public Class OutlineTests
         f.oTv.ExpandAll()
         Drop(f, Find(f.oTv.Nodes, "Task B"), Find(f.oTv.Nodes, "Chapter 2"))
         Assert.Equal("Chapter 1(Task A),Chapter 2(Task B,Task C)", Names(f.oTv.Nodes))
-        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Chapter 2")
+        ' Saving from an item saves the whole branch it is in.
+        f.oTv.SelectedNode = Find(f.oTv.Nodes, "Task B")
         f.MenuSave.PerformClick()
         Assert.Equal("4|Chapter 2\Task B", Scalar(sFile, "SELECT iParentID || '|' || sfullname FROM CourseX WHERE uid = 3"))
         Assert.Equal("Chapter 1,Task A,Chapter 2,Task B,Task C", Scalar(sFile, "SELECT group_concat(sName) FROM (SELECT sName FROM CourseX ORDER BY iSort)"))
         f.btnReload.PerformClick()
         Assert.Equal("Chapter 1(Task A),Chapter 2(Task B,Task C)", Names(f.oTv.Nodes))
+        f.oTv.ExpandAll()
+        Drop(f, Find(f.oTv.Nodes, "Chapter 1"), Find(f.oTv.Nodes, "Task C"))
+        Assert.Equal("Chapter 2(Task B,Task C(Chapter 1(Task A)))", Names(f.oTv.Nodes))
     End Sub
 
     <Fact>
