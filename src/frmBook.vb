@@ -79,8 +79,9 @@ Public Class frmBook
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
 
-                ' The name is assigned through Text, not Rtf, so it arrives as plain text.
-                RichTextBox2.Text = IIf(myReader("sName") = "", "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}", myReader("sName"))
+                ' The name is assigned through Text, not Rtf, so it arrives as plain text; an empty
+                ' name gives the spacer.
+                If myReader("sName").ToString = "" Then RichTextBox2.Rtf = "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}" : RichTextBox2.Select(0, 0) Else RichTextBox2.Text = myReader("sName")
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
                 RichTextBox1.Focus()
@@ -96,7 +97,7 @@ Public Class frmBook
                 RichTextBox1.Paste()
 
                 'copy note
-                RichTextBox2.Rtf = IIf(myReader("mTemp") = "", "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}", myReader("mTemp")) : RichTextBox2.Select(0, 0)
+                RichTextBox2.Rtf = IIf(myReader("mTemp").ToString = "", "{\rtf1\ansi\ansicpg936\deff0{\fonttbl{\f0\fswiss\fcharset0 Arial;}{\f1\fnil\fcharset134 \'cb\'ce\'cc\'e5;}}\viewkind4\uc1\pard\lang2052\f0\fs18\par\par\f1\par}", myReader("mTemp")) : RichTextBox2.Select(0, 0)
                 ' The note is loaded as RTF, so it keeps its stored formatting when pasted.
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
@@ -118,7 +119,7 @@ Public Class frmBook
             MsgBox("系统问题，请与管理员联系。", MsgBoxStyle.Information, "提示")
         Finally
             ' This runs after a failure as well, so the completion message follows any error box.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             Threading.Thread.Sleep(1)
             MessageBox.Show(Me, "预览完成！结果在屏幕中，请查看文档正确性。")
         End Try
@@ -171,11 +172,12 @@ Public Class frmBook
             RichTextBox1.Rtf = ""
 
             While myReader.Read
-                ' The same document is reused for every file, so its editable content is cleared
-                ' before each section.
+                ' The same document is reused for every file, so its content is deleted before each
+                ' section; DeleteAllEditableRanges only removes editing permissions.
                 doc.Select()
                 doc.SelectAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
                 doc.DeleteAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
+                doc.Content.Delete()
                 ' strData names the files; a row with sName "L1" yields T-L1.mht, D-L1.mht and
                 ' P-L1.mht, and a null name gives "xxx". Rows with the same name overwrite each
                 ' other's files.
@@ -195,14 +197,14 @@ Public Class frmBook
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
                 RichTextBox1.Focus()
-                RichTextBox1.SelectAll()
+                RichTextBox1.Select(RichTextBox1.TextLength, 0)
                 RichTextBox1.Paste()
 
                 RichTextBox2.Rtf = myReader("mTaskResult") : RichTextBox2.Select(0, 0)
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
-                RichTextBox1.SelectAll()
+                RichTextBox1.Select(RichTextBox1.TextLength, 0)
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
                 Threading.Thread.Sleep(1)
@@ -224,6 +226,7 @@ Public Class frmBook
                 doc.Select()
                 doc.SelectAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
                 doc.DeleteAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
+                doc.Content.Delete()
                 RichTextBox2.Text = vbCrLf & "【相关技术】" & vbCrLf
                 RichTextBox2.SelectAll()
                 RichTextBox2.SelectionFont = New Font(fntSettings.FontFamily, fntH1Size, ftStyle)
@@ -235,7 +238,7 @@ Public Class frmBook
                 RichTextBox2.Text = "" & vbCrLf
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
-                RichTextBox1.SelectAll()
+                RichTextBox1.Select(RichTextBox1.TextLength, 0)
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
 
@@ -243,7 +246,7 @@ Public Class frmBook
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
-                RichTextBox1.SelectAll()
+                RichTextBox1.Select(RichTextBox1.TextLength, 0)
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
                 Threading.Thread.Sleep(1)
@@ -263,6 +266,7 @@ Public Class frmBook
                 doc.Select()
                 doc.SelectAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
                 doc.DeleteAllEditableRanges(Microsoft.Office.Interop.Word.WdEditorType.wdEditorCurrent)
+                doc.Content.Delete()
                 RichTextBox2.Text = vbCrLf & "【示例演练】" & vbCrLf
                 RichTextBox2.SelectAll()
                 RichTextBox2.SelectionFont = New Font(fntSettings.FontFamily, fntH1Size, ftStyle)
@@ -274,7 +278,7 @@ Public Class frmBook
                 RichTextBox2.Focus()
                 RichTextBox2.SelectAll()
                 RichTextBox2.Copy()
-                RichTextBox1.SelectAll()
+                RichTextBox1.Select(RichTextBox1.TextLength, 0)
                 RichTextBox1.Focus()
                 RichTextBox1.Paste()
                 Threading.Thread.Sleep(1)
@@ -298,7 +302,7 @@ Public Class frmBook
             MsgBox("系统问题，可能是不符合系统文件命名规则或者输入的内容为空。", MsgBoxStyle.Information, "提示")
         Finally
             ' Word is closed without saving and quit even when the export stopped early.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             ' 这里关闭文件 
             doc.Close(bSaveLastUpdate, Missing, Missing)
             ' 最后退出 
@@ -382,6 +386,9 @@ Public Class frmBook
             End If
         Catch ex As Exception
             MsgBox("系统问题，请与管理员联系。", MsgBoxStyle.Information, "提示")
+        Finally
+            ' Word is quit here when the dialog was cancelled or the save failed.
+            If App IsNot Nothing Then App.Application.Quit(bSaveLastUpdate, Missing, Missing)
         End Try
 
     End Sub

@@ -11,8 +11,19 @@ Namespace Global.Microsoft.Office.Interop.Word
         wdEditorCurrent = -6
     End Enum
 
+    ''' <summary>
+    ''' The document's whole text.
+    ''' </summary>
+    Public Class Range
+        Friend ReadOnly Text As New System.Text.StringBuilder
+
+        Public Sub Delete(ByVal ParamArray rest() As Object)
+            Text.Length = 0
+        End Sub
+    End Class
+
     Public Class Document
-        Friend ReadOnly Content As New Text.StringBuilder
+        Public ReadOnly Content As New Range
 
         Public Sub [Select]()
         End Sub
@@ -20,12 +31,14 @@ Namespace Global.Microsoft.Office.Interop.Word
         Public Sub SelectAllEditableRanges(Optional ByVal EditorID As Object = Nothing)
         End Sub
 
+        ''' <summary>
+        ''' Removes editing permissions, which this stand-in keeps none of; the text stays.
+        ''' </summary>
         Public Sub DeleteAllEditableRanges(Optional ByVal EditorID As Object = Nothing)
-            Content.Length = 0
         End Sub
 
         Public Sub SaveAs(ByVal FileName As Object, ByVal FileFormat As Object, ByVal ParamArray rest() As Object)
-            IO.File.WriteAllText(CStr(FileName), Content.ToString)
+            IO.File.WriteAllText(CStr(FileName), Content.Text.ToString)
         End Sub
 
         Public Sub Close(ByVal ParamArray rest() As Object)
@@ -59,11 +72,11 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
 
         Public Sub TypeParagraph()
-            Doc.Content.AppendLine()
+            Doc.Content.Text.AppendLine()
         End Sub
 
         Public Sub Paste()
-            Doc.Content.Append(Clipboard.GetText())
+            Doc.Content.Text.Append(Clipboard.GetText())
         End Sub
     End Class
 

@@ -47,9 +47,12 @@ Public Class BookTests
                               book.Close()
                           End Sub)
         f.btnMater.PerformClick()
-        Assert.Contains("Result Task C", IO.File.ReadAllText(IO.Path.Combine(sDir, "T-Task C.mht")))
-        Assert.Contains("Tech Task C", IO.File.ReadAllText(IO.Path.Combine(sDir, "D-Task C.mht")))
-        Assert.Contains("Demo Chapter 2", IO.File.ReadAllText(IO.Path.Combine(sDir, "P-Chapter 2.mht")))
+        ' Each file holds its own heading and body, and nothing of the files before it.
+        Assert.Matches("Task C\s+Result Task C", IO.File.ReadAllText(IO.Path.Combine(sDir, "T-Task C.mht")))
+        Dim sNote As String = IO.File.ReadAllText(IO.Path.Combine(sDir, "D-Task C.mht"))
+        Assert.Matches("【相关技术】\s+Tech Task C", sNote)
+        Assert.DoesNotContain("Result", sNote)
+        Assert.Matches("【示例演练】\s+Demo Chapter 2", IO.File.ReadAllText(IO.Path.Combine(sDir, "P-Chapter 2.mht")))
     End Sub
 
 End Class
