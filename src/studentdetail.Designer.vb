@@ -192,7 +192,7 @@ Partial Class studentdetail
         Me.txtSchool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtSchool.Location = New System.Drawing.Point(91, 116)
         Me.txtSchool.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.txtSchool.MaxLength = 1
+        Me.txtSchool.MaxLength = 50
         Me.txtSchool.Name = "txtSchool"
         Me.txtSchool.Size = New System.Drawing.Size(225, 22)
         Me.txtSchool.TabIndex = 128

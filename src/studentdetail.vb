@@ -26,6 +26,7 @@ Public Class studentdetail
                 cmdCurrent.CommandText = stsql
                 rs = cmdCurrent.ExecuteReader
                 If Not rs.Read Then
+                    rs.Close()
                     MsgBox("您还没有参加实训，或者没有登记个人信息，请与负责人联系。")
                     Return
                 End If
@@ -53,6 +54,7 @@ Public Class studentdetail
 
             End If
         Catch Err As Exception
+            If rs IsNot Nothing Then rs.Close()
             MsgBox(Err.Message.ToString)
         End Try
 
@@ -132,8 +134,8 @@ Public Class studentdetail
                 cmdCurrent.Parameters.AddWithValue("@Birthday", Me.dtpBirthday.Value.ToString)
                 updatesql = updatesql & ",[Note] = ?"
                 cmdCurrent.Parameters.AddWithValue("@Note", Me.txtNote.Text)
-                updatesql = updatesql & " WHERE Name = ?"
-                cmdCurrent.Parameters.AddWithValue("@Name", Me.txtName.Text)
+                updatesql = updatesql & " WHERE UserID = ?"
+                cmdCurrent.Parameters.AddWithValue("@UserID", _id)
 
                 cmdCurrent.CommandText = updatesql
                 cmdCurrent.ExecuteNonQuery()

@@ -158,10 +158,17 @@ Public Class ToolbarTests
     <Fact>
     Public Sub PersonalDetailsShowAndSaveUserOne()
         Dim sFile As String = Make()
+        ' Another user of the same name keeps his own record.
+        Scalar(sFile, "INSERT INTO Users (UserID, Name, Note) VALUES (2, 'student', '其他')")
         Dim f As frmMain = Open(sFile)
         Answer("studentdetail", Sub(d)
                                     Dim dlg As studentdetail = CType(d, studentdetail)
                                     Assert.Equal("student", dlg.txtName.Text)
+                                    ' Typed one character at a time, as a user types.
+                                    For Each ch As Char In "北京大学计算机学院"
+                                        Dim m As Message = Message.Create(dlg.txtSchool.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)
+                                        GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.txtSchool, New Object() {m})
+                                    Next
                                     Assert.Equal(#1/2/2000#, dlg.dtpBirthday.Value.Date)
                                     Assert.Equal(#9/1/2026#, dlg.dtpRegister.Value.Date)
                                     dlg.dtpBirthday.Value = #5/6/1999#
@@ -178,6 +185,8 @@ Public Class ToolbarTests
         f.btnInfo.PerformClick()
         Assert.Equal(#5/6/1999#, dBirth)
         Assert.Equal("Java", Scalar(sFile, "SELECT Note FROM Users WHERE UserID = 1"))
+        Assert.Equal("北京大学计算机学院", Scalar(sFile, "SELECT School FROM Users WHERE UserID = 1"))
+        Assert.Equal("其他", Scalar(sFile, "SELECT Note FROM Users WHERE UserID = 2"))
         Assert.Equal(CStr(Int(DateDiff(DateInterval.Day, #5/6/1999#, Date.Today) / 365.25)), Scalar(sFile, "SELECT Age FROM Users WHERE UserID = 1"))
     End Sub
 
