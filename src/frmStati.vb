@@ -32,11 +32,13 @@ Public Class frmStati
         S = S.Replace(System.Environment.NewLine, " ")
         Dim separators() As Char = {".", "?", "!", ";", vbCr}
         Dim sSentences() As String = S.Split(separators, System.StringSplitOptions.RemoveEmptyEntries)
+        Dim start As Integer = 0
         Try
             For Word As Integer = 0 To sSentences.Length - 1
-                Dim size As Integer = S.IndexOf(sSentences(Word).ToString)
-                Dim arrChar() As Char = S.Trim.ToCharArray()
+                Dim size As Integer = S.IndexOf(sSentences(Word).ToString, start)
+                Dim arrChar() As Char = S.ToCharArray()
                 Dim sep As Char = arrChar(size + sSentences(Word).Length)
+                start = size + sSentences(Word).Length
                 arrList.Add(sSentences(Word).ToString.Trim & sep.ToString)
             Next
         Catch ex As Exception
@@ -285,6 +287,8 @@ Public Class frmStati
             End While
 
         Catch ex As Exception
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
         ProgressBar1.Value = 0
         Return (line)

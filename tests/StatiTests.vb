@@ -32,6 +32,8 @@ Public Class StatiTests
         f.cboExt.Text = "*.java"
         f.btnCount.PerformClick()
         Assert.Equal("总代码量：2", f.lblLine.Text)
+        ' The counted file is closed again, so it can be edited.
+        IO.File.AppendAllText(IO.Path.Combine(sSource, "A.java"), vbLf)
         f.btnAnaly.PerformClick()
         Assert.Equal("总代码重复率：67%", f.lbl.Text)
         f.Close()
