@@ -29,14 +29,14 @@ Public Class CDataServices
 
         Try
             ' OleDb binds parameters by position, so the first placeholder in sSql receives
-            ' srtftemp; a Nothing srtftemp throws, and all errors here are dropped without a
-            ' message.
+            ' srtftemp; a Nothing srtftemp throws, and every error goes on to the caller.
             dbCmd.CommandText = sSql '@关键字:引用外接数据源的名称
             '解决短文件不存储的bug
             dbCmd.Parameters.Add("@mTemp", OleDbType.LongVarChar, srtftemp.Length, "mTemp").Value = srtftemp
 
             dbCmd.ExecuteNonQuery()
         Catch ex As System.Exception
+            Throw
         End Try
 
     End Sub
