@@ -105,7 +105,7 @@ Partial Public Class frmMain
         ' The node Tag holds the record uid. Records are not shown while an added node is still
         ' unsaved.
         If g_bState_NodeAdd = False Then ShowRecord(oTv.SelectedNode.Tag)
-        ToolStrip1.Items(1).Enabled = True
+        btnExpandAll.Enabled = True
     End Sub
 
     Public Sub ShowRecord(ByVal iUID As String)
@@ -253,10 +253,8 @@ Partial Public Class frmMain
     End Sub
     Public Sub SetUIState(ByVal bNodesPresent As Boolean, _
                           ByVal bNodeSelected As Boolean, ByVal bNodesDirty As Boolean)
-        ' Items(1) is btnExpandAll and Items(2) is btnCollAll, by the order of the AddRange in the
-        ' designer. Reordering ToolStrip1 changes which buttons these lines touch.
-        ToolStrip1.Items(2).Enabled = True
-        ToolStrip1.Items(1).Enabled = True
+        btnCollAll.Enabled = True
+        btnExpandAll.Enabled = True
 
         If bNodesPresent = True Then
             'Some nodes are present
@@ -299,7 +297,7 @@ Partial Public Class frmMain
     Private Sub btnFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ods As OpenFileDialog = New OpenFileDialog
         If ods.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ToolStrip1.Items(1).Enabled = True
+            btnExpandAll.Enabled = True
         End If
 
     End Sub
