@@ -80,8 +80,7 @@ Public Class CDataServices
             Dim dbCmd As OleDbCommand = modGlobals.m_cn.CreateCommand()
 
             dbCmd.CommandText = sSql
-            Dim reader As OleDbDataReader = dbCmd.ExecuteReader()
-            GetReader = reader
+            GetReader = dbCmd.ExecuteReader()
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, modGlobals.g_myAppConsts.MsgCaption)
@@ -95,10 +94,8 @@ Public Class CDataServices
     Public Function GetScalar(ByVal sSql As String) As Integer
         Try
             Dim dbCmd As OleDbCommand = modGlobals.m_cn.CreateCommand()
-            Dim result As Integer
             dbCmd.CommandText = sSql
-            result = CInt(dbCmd.ExecuteScalar())
-            GetScalar = result
+            GetScalar = CInt(dbCmd.ExecuteScalar())
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, modGlobals.g_myAppConsts.MsgCaption)

@@ -69,8 +69,7 @@ Partial Public Class frmMain
         ' An empty g_sDbLocation means first use. A missing file shows a message and the form
         ' stays without data.
         If Not String.IsNullOrEmpty(g_sDbLocation) Then
-            Dim sFile As String = g_sDbLocation
-            If System.IO.File.Exists(sFile) Then loadDatabase(g_sDbLocation) Else Dim dlgMsg As New frmDemo("实训项目库文件已经不存在或移动了位置，请重新设置。") : dlgMsg.ShowDialog()
+            If System.IO.File.Exists(g_sDbLocation) Then loadDatabase(g_sDbLocation) Else Dim dlgMsg As New frmDemo("实训项目库文件已经不存在或移动了位置，请重新设置。") : dlgMsg.ShowDialog()
         Else
             Dim dlgMsg As New frmDemo("您是第一次使用本系统，还没有设置实训项目库文件，请使用【选择项目】按钮 来选择文件。") : dlgMsg.ShowDialog()
         End If
@@ -349,13 +348,13 @@ Partial Public Class frmMain
                 If newCaption <> "" Then
                     ' Names are capped at 50 characters. On Yes a 62-character name keeps its
                     ' first 50.
-                    If Len(newCaption) > CInt(50) Then
+                    If Len(newCaption) > 50 Then
                         msgResponse = MsgBox("类别名称过长" & vbCrLf & _
                                              "不能超过50个字符！", _
                                              MsgBoxStyle.YesNo + MsgBoxStyle.Question, "修改类别名称")
                         If msgResponse = vbYes Then
                             ' user chose Yes.
-                            newCaption = newCaption.Substring(0, CInt(50))
+                            newCaption = newCaption.Substring(0, 50)
                             tn.Text = newCaption
                             g_bState_NodesDirty = True
                             SetUIState(g_bState_NodesPresent, g_bState_NodeSelected, g_bState_NodesDirty)
@@ -446,12 +445,12 @@ Partial Public Class frmMain
         cmd = cmd & ",bRecordRead=1"
         ' mTemp is passed as the ? parameter rather than placed in the SQL text.
         cmd = cmd & ",mTemp = ? "
-        cmd = cmd & " WHERE uid = " & Val(Label1.Text.ToString) & ";"
+        cmd = cmd & " WHERE uid = " & Val(Label1.Text) & ";"
         ' The node turns red before the write, so it stays red even if the update fails.
         oTv.SelectedNode.ForeColor = Color.Red
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Try
-            CDataSvcs.UpdateRecord(cmd, rtfTemp.ToString)
+            CDataSvcs.UpdateRecord(cmd, rtfTemp)
             Threading.Thread.Sleep(1)
         Catch ex As Exception
             Dim dlgMsg As New frmDemo("内存过低，或者内容太多，请重新保存内容！")
@@ -474,7 +473,7 @@ Partial Public Class frmMain
         dlgMsg.ShowDialog()
         If dlgMsg.DialogResult = System.Windows.Forms.DialogResult.OK Then
             ' On Cancel rtfTemp keeps its previous text and nothing is saved.
-            rtfTemp = dlgMsg.rtfTemp.RichTextBox.Rtf.ToString
+            rtfTemp = dlgMsg.rtfTemp.RichTextBox.Rtf
             SaveContent()
         End If
 

@@ -8,10 +8,9 @@ Public Class frmStati
     ''' </summary>
     Private Function SplitSentences(ByVal sSourceText As String) As ArrayList
         Dim allSentences As New ArrayList
-        Dim Words As String = sSourceText
         'Split text on period followoed by spaces.
         Dim sSentences As String() = _
-        Regex.Split(Words, "(?<=['""A-Za-z0-9][\.\!\?])\s+(?=[A-Z])")
+        Regex.Split(sSourceText, "(?<=['""A-Za-z0-9][\.\!\?])\s+(?=[A-Z])")
         Dim iSentences As Integer = 0
         For iSentences = 0 To sSentences.Length - 1
             Dim SingleSentence As String
@@ -35,11 +34,11 @@ Public Class frmStati
         Dim start As Integer = 0
         Try
             For Word As Integer = 0 To sSentences.Length - 1
-                Dim size As Integer = S.IndexOf(sSentences(Word).ToString, start)
+                Dim size As Integer = S.IndexOf(sSentences(Word), start)
                 Dim arrChar() As Char = S.ToCharArray()
                 Dim sep As Char = arrChar(size + sSentences(Word).Length)
                 start = size + sSentences(Word).Length
-                arrList.Add(sSentences(Word).ToString.Trim & sep.ToString)
+                arrList.Add(sSentences(Word).Trim & sep)
             Next
         Catch ex As Exception
 
@@ -58,13 +57,12 @@ Public Class frmStati
         Dim sSentences() As String = S.Split(separators, System.StringSplitOptions.RemoveEmptyEntries)
         Dim arr As New ArrayList
         For Word As Integer = 0 To sSentences.Length - 1
-            sSentences(Word) = sSentences(Word).ToString.Trim
-            arr.Add(sSentences(Word).ToString)
+            sSentences(Word) = sSentences(Word).Trim
+            arr.Add(sSentences(Word))
 
 
         Next
-        Dim result As Integer = GenerateWordCount(arr, lst)
-        result.ToString()
+        GenerateWordCount(arr, lst)
         Return arr
     End Function
 
@@ -80,7 +78,7 @@ Public Class frmStati
         Dim sSentences As String() = _
         Regex.Split(Text, "(?<=['""A-Za-z0-9][\.\!\?])\s+(?=[A-Z])")
         For iSentence As Integer = 0 To sSentences.Length - 1
-            Dim sentence As String = sSentences(iSentence).ToString()
+            Dim sentence As String = sSentences(iSentence)
             sentence = sentence.Trim
             Dim allChars As Char() = sentence.ToCharArray()
             For iCounter As Integer = 0 To allChars.Length - 1
@@ -106,16 +104,14 @@ Public Class frmStati
             Dim sWords As String() = sSentence.Split(allChars, System.StringSplitOptions.RemoveEmptyEntries)
             iWords += sWords.Length
             For iCounter As Integer = 0 To sWords.Length - 1
-                lst.Items.Add(sWords(iCounter).ToString())
+                lst.Items.Add(sWords(iCounter))
             Next
         Next
         Return iWords
     End Function
 
     Function GenerateSentenceCount(ByVal allSentences As String()) As Integer
-        Dim iSentenceCount As Integer = 0
-        iSentenceCount = allSentences.Length
-        Return iSentenceCount
+        Return allSentences.Length
     End Function
 
     Private Sub DirectoryTreeview1_ExpTreeNodeSelected(ByVal SelPath As String, ByVal Item As DirectoryTreeview.CShItem)
@@ -194,7 +190,7 @@ Public Class frmStati
             ' Words from every reference file pile up in lstWordsDest, which is not cleared
             ' between files. The list is the union of all reference words, duplicates included.
             For Each FileName In My.Computer.FileSystem.GetFiles(lblD.Text, FileIO.SearchOption.SearchAllSubDirectories, cboExt.Text)
-                Text = File.ReadAllText(FileName).ToString()
+                Text = File.ReadAllText(FileName)
                 AllWords = IDontCareHowItEndsParser(Text, lstWordsDest)
                 ' Millisecond is always 0 to 999, inside the bar's 0 to 1000 range. The bar shows
                 ' activity, not progress.
@@ -205,7 +201,7 @@ Public Class frmStati
             ' back to 1 keeps an empty reference folder from dividing by zero.
             RateP = IIf(lstWordsDest.Items.Count = 0, 1, lstWordsDest.Items.Count)
             For Each FileName In My.Computer.FileSystem.GetFiles(lblS.Text, FileIO.SearchOption.SearchAllSubDirectories, cboExt.Text)
-                Text = File.ReadAllText(FileName).ToString()
+                Text = File.ReadAllText(FileName)
                 ' Each source file is scored on its own words only, so the list must be emptied
                 ' before it is parsed.
                 lstWordsSource.Items.Clear()

@@ -55,7 +55,7 @@ Public Class studentdetail
             End If
         Catch Err As Exception
             If rs IsNot Nothing Then rs.Close()
-            MsgBox(Err.Message.ToString)
+            MsgBox(Err.Message)
         End Try
 
     End Sub
