@@ -98,8 +98,9 @@ INSERT INTO Users (UserID, Name, UserPassword, BirthDay, addDate) VALUES (1, 'st
     End Function
 
     ''' <summary>
-    ''' Answers the next file dialog by typing sPath as the file name and pressing sButton. Mono opens the
-    ''' dialog on the Desktop when the folder it last showed is gone, and warns first if that is missing too.
+    ''' Answers the next file dialog by typing sPath as the file name and pressing sButton. Mono
+    ''' opens the dialog on the Desktop when the folder it last showed is gone, and warns first if
+    ''' that is missing too.
     ''' </summary>
     Public Sub AnswerFileDialog(ByVal sPath As String, ByVal sButton As String)
         IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
